@@ -1,0 +1,4 @@
+Namespace SplitterOrientation
+Partial Public Class DefaultVB
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Partial Public Class test
+    Inherits System.Web.UI.Page
+
+End Class
