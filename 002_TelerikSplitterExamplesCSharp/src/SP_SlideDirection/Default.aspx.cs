@@ -36,8 +36,6 @@ namespace Telerik.SplitterExamplesCSharp.SP_SlideDirection
         protected RadSlidingZone Radslidingzone3;
         protected RadPane Radpane3;
         protected RadSplitter Radsplitter2;
-        protected RadPane RadPane1;
-        protected RadPane RadPane2;
         protected RadSplitter RadSplitter1;
 
         private void Page_Load(object sender, System.EventArgs e)
