@@ -123,4 +123,14 @@ Public Class PageTests
         Assert.Matches("Content of Pane 1[\s\S]*Content of Pane 2", leftPane)
     End Sub
 
+    <Fact>
+    Public Sub NewsGridListsEveryNewsRowInOrder()
+        Dim html As String = New SiteClient().Open("Default/default.aspx")
+        Dim rows As String() = Regex.Matches(html.Substring(html.IndexOf("id=""NewsGrid""", StringComparison.Ordinal)), "<tr>\s*<td>(\d+)</td><td>[^<]*2026[^<]*</td><td>([^<]*)</td>").
+            Select(Function(m) m.Groups(1).Value & " " & m.Groups(2).Value).ToArray()
+        Assert.Equal({"1 The splitter examples now run on Mono behind nginx.",
+                      "2 Sliding zones show one tab per sliding pane.",
+                      "3 Skins are picked from the folders under the skins path."}, rows)
+    End Sub
+
 End Class

@@ -1,5 +1,6 @@
 using System;
 using System.Collections.Generic;
+using System.Linq;
 using System.Text.RegularExpressions;
 using Xunit;
 
@@ -143,6 +144,20 @@ namespace Telerik.SplitterExamplesCSharp.Tests
             leftPane = leftPane.Substring(0, leftPane.IndexOf("id=\"RadSplitbar1\"", StringComparison.Ordinal));
             Assert.Equal(new[] { "Pane 1", "Pane 2" }, SiteClient.Tabs(leftPane));
             Assert.Matches("Content of Pane 1[\\s\\S]*Content of Pane 2", leftPane);
+        }
+
+        [Fact]
+        public void NewsGridListsEveryNewsRowInOrder()
+        {
+            string html = new SiteClient().Open("Default/DefaultCS.aspx");
+            string[] rows = Regex.Matches(html.Substring(html.IndexOf("id=\"NewsGrid\"", StringComparison.Ordinal)), "<tr>\\s*<td>(\\d+)</td><td>[^<]*2026[^<]*</td><td>([^<]*)</td>")
+                .Select(m => m.Groups[1].Value + " " + m.Groups[2].Value).ToArray();
+            Assert.Equal(new[]
+            {
+                "1 The splitter examples now run on Mono behind nginx.",
+                "2 Sliding zones show one tab per sliding pane.",
+                "3 Skins are picked from the folders under the skins path.",
+            }, rows);
         }
     }
 }
