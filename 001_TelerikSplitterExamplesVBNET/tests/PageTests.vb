@@ -37,8 +37,7 @@ Public Class PageTests
     <Fact>
     Public Sub SaveStateButtonsPostBackToTheSameSplitters()
         Dim site As New SiteClient()
-        site.Open("SaveState/default_SaveState.aspx")
-        Dim before As String() = SiteClient.ItemsFrom(site.Html, "RadSplitter1")
+        Dim before As String() = SiteClient.ItemsFrom(site.Open("SaveState/default_SaveState.aspx"), "RadSplitter1")
         Assert.Equal(before, SiteClient.ItemsFrom(site.PostBack("Button1", "Button1"), "RadSplitter1"))
         Assert.Equal(before, SiteClient.ItemsFrom(site.PostBack("Button2", "Button2"), "RadSplitter1"))
     End Sub

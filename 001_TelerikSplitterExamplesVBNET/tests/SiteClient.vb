@@ -11,7 +11,7 @@ Public Class SiteClient
     Private ReadOnly client As New HttpClient(New HttpClientHandler With {.CookieContainer = New CookieContainer()}) With {
         .BaseAddress = New Uri("http://127.0.0.1:8081/")}
     Private path As String
-    Public Html As String
+    Private Html As String
 
     Public Function Open(pagePath As String) As String
         path = pagePath

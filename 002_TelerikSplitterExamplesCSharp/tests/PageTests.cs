@@ -46,8 +46,7 @@ namespace Telerik.SplitterExamplesCSharp.Tests
         public void SaveStateButtonsPostBackToTheSameSplitters()
         {
             var site = new SiteClient();
-            site.Open("SaveState/DefaultCS.aspx");
-            string[] before = SiteClient.ItemsFrom(site.Html, "RadSplitter1");
+            string[] before = SiteClient.ItemsFrom(site.Open("SaveState/DefaultCS.aspx"), "RadSplitter1");
             Assert.Equal(before, SiteClient.ItemsFrom(site.PostBack("Button1", "Button1"), "RadSplitter1"));
             Assert.Equal(before, SiteClient.ItemsFrom(site.PostBack("Button2", "Button2"), "RadSplitter1"));
         }

@@ -19,12 +19,12 @@ namespace Telerik.SplitterExamplesCSharp.Tests
             BaseAddress = new Uri("http://127.0.0.1:8082/")
         };
         private string path;
-        public string Html;
+        private string html;
 
         public string Open(string pagePath)
         {
             path = pagePath;
-            return Html = Read(client.GetAsync(path).Result);
+            return html = Read(client.GetAsync(path).Result);
         }
 
         /// <summary>
@@ -34,10 +34,10 @@ namespace Telerik.SplitterExamplesCSharp.Tests
         public string PostBack(string name, string value)
         {
             var fields = new Dictionary<string, string>();
-            foreach (Match m in Regex.Matches(Html, "<input type=\"hidden\" name=\"([^\"]+)\" id=\"[^\"]+\" value=\"([^\"]*)\""))
+            foreach (Match m in Regex.Matches(html, "<input type=\"hidden\" name=\"([^\"]+)\" id=\"[^\"]+\" value=\"([^\"]*)\""))
                 fields[m.Groups[1].Value] = WebUtility.HtmlDecode(m.Groups[2].Value);
             fields[name] = value;
-            return Html = Read(client.PostAsync(path, new FormUrlEncodedContent(fields)).Result);
+            return html = Read(client.PostAsync(path, new FormUrlEncodedContent(fields)).Result);
         }
 
         private static string Read(HttpResponseMessage response)
