@@ -26,10 +26,10 @@ Partial Public Class DefaultVB
             RadioButtonList1.DataSource = skinsList
             RadioButtonList1.DataBind()
 
-            ' RadSplitter1.Skin must match the value of one item, because FindByValue returns
-            ' Nothing when no item matches.
+            ' FindByValue returns Nothing when no item matches RadSplitter1.Skin; the list then
+            ' has no selection.
             selectedListItem = RadioButtonList1.Items.FindByValue(RadSplitter1.Skin)
-            selectedListItem.Selected = True
+            If selectedListItem IsNot Nothing Then selectedListItem.Selected = True
         End If
     End Sub
 

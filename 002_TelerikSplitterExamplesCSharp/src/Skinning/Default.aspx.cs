@@ -59,10 +59,11 @@ namespace Telerik.SplitterExamplesCSharp.Skinning
                 RadioButtonList1.DataSource = list;
                 RadioButtonList1.DataBind();
 
-                // FindByValue returns null when no folder matches the splitter's current Skin, and
-                // setting Selected then throws.
+                // FindByValue returns null when no folder matches the splitter's current Skin; the
+                // list then has no selection.
                 ListItem item = RadioButtonList1.Items.FindByValue(this.RadSplitter1.Skin);
-                item.Selected = true;
+                if (item != null)
+                    item.Selected = true;
             }
         } 
       
