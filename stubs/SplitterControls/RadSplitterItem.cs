@@ -8,8 +8,7 @@ namespace Telerik.WebControls
     {
         Forward,
         Backward,
-        Both,
-        ForwardAndBackward
+        Both
     }
 
     public enum RadSplitterPaneScrolling

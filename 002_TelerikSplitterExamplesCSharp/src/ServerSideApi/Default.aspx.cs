@@ -89,7 +89,7 @@ namespace Telerik.SplitterExamplesCSharp.ServerSideApi
         private void AddSplitBarAtStart_Click(object sender, System.EventArgs e)
         {
             RadSplitBar newSplitBar = new RadSplitBar();
-            newSplitBar.CollapseMode = RadSplitBarCollapseMode.ForwardAndBackward;
+            newSplitBar.CollapseMode = RadSplitBarCollapseMode.Both;
             this.RadSplitter1.Items.Insert(0, newSplitBar);
         }
 
