@@ -51,9 +51,12 @@ Namespace [Default]
 			Dim dbCommand As New OleDbCommand("SELECT NewsID, NewsDate, NewsText FROM News", dbConnection)
 			' The reader is forward-only and needs the open connection, so DataBind must finish
 			' before Close.
-			Me.NewsGrid.DataSource = dbCommand.ExecuteReader()
-			Me.NewsGrid.DataBind()
-			dbConnection.Close()
+			Try
+				Me.NewsGrid.DataSource = dbCommand.ExecuteReader()
+				Me.NewsGrid.DataBind()
+			Finally
+				dbConnection.Close()
+			End Try
 		End Sub
 
 

@@ -50,10 +50,15 @@ namespace Telerik.SplitterExamplesCSharp.Default
 		{
 			OleDbConnection aConn = CreateConnection();
 			OleDbCommand objCmdSelect = new OleDbCommand ("SELECT NewsID, NewsDate, NewsText FROM News", aConn);
-			NewsGrid.DataSource = objCmdSelect.ExecuteReader() ;
-			NewsGrid.DataBind() ;
-			// If the query or the bind throws, this line is skipped and the connection stays open.
-			aConn.Close();
+			try
+			{
+				NewsGrid.DataSource = objCmdSelect.ExecuteReader() ;
+				NewsGrid.DataBind() ;
+			}
+			finally
+			{
+				aConn.Close();
+			}
 		}
 
 		override protected void OnInit (EventArgs e) 
