@@ -130,10 +130,10 @@ namespace Telerik.SplitterExamplesCSharp.ServerSideApi
 
         private void RemoveFirstSplitBar_Click(object sender, System.EventArgs e)
         {
-            ArrayList panes = this.RadSplitter1.GetSplitBars();
+            ArrayList splitBars = this.RadSplitter1.GetSplitBars();
             // GetSplitBars returns only split bars. Its first entry's Index maps back to a
             // position in Items, the same way as for panes.
-            RadSplitBar splitbar = (RadSplitBar)panes[0];
+            RadSplitBar splitbar = (RadSplitBar)splitBars[0];
             int splitbarIndex = splitbar.Index;
             this.RadSplitter1.Items.RemoveAt(splitbarIndex);
         }
