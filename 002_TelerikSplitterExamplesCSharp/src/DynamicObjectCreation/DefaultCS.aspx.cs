@@ -26,9 +26,9 @@ namespace Telerik.SplitterExamplesCSharp.DynamicObjectCreation
 
 			RadPane rp_left = new RadPane();
 			rp_left.Width=Unit.Pixel(100);
-			Label q = new Label();
-			q.Text="Content of Left Pane";
-			rp_left.Controls.Add(q);
+			Label lbl_left = new Label();
+			lbl_left.Text="Content of Left Pane";
+			rp_left.Controls.Add(lbl_left);
 			// Items come out in the order they are added, so each pane has to be followed by its
 			// splitbar.
 			rsp.Items.Add(rp_left);
@@ -59,9 +59,9 @@ namespace Telerik.SplitterExamplesCSharp.DynamicObjectCreation
 			rs2.ID="NestedSplitter2";
 
 			RadPane rp_up = new RadPane();
-			Label u = new Label();
-			u.Text = "Nested Splitter Top Text";
-			rp_up.Controls.Add(u);
+			Label lbl_up = new Label();
+			lbl_up.Text = "Nested Splitter Top Text";
+			rp_up.Controls.Add(lbl_up);
 			rs2.Items.Add(rp_up);
 
 			RadSplitBar rsb_3;
@@ -71,9 +71,9 @@ namespace Telerik.SplitterExamplesCSharp.DynamicObjectCreation
 
 			
 			RadPane rp_below = new RadPane();
-			Label v = new Label();
-			v.Text="Nested Splitter Bottom Text";
-			rp_below.Controls.Add(v);
+			Label lbl_below = new Label();
+			lbl_below.Text="Nested Splitter Bottom Text";
+			rp_below.Controls.Add(lbl_below);
 			rs2.Items.Add(rp_below);
 		
 			// The nested splitter sits inside a pane, and a pane's size is what gives the inner
