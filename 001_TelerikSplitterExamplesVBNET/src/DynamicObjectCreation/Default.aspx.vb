@@ -24,31 +24,31 @@ Namespace DynamicObjectCreation
 			mySplitter.Width = Unit.Pixel(700)
 			mySplitter.Height = Unit.Pixel(200)
 
-			Dim myPane2 As New RadPane
-			myPane2.Width = Unit.Pixel(100)
-			Dim myLabel2 As New Label
-			myLabel2.Text = "Content of Left Pane"
-			myPane2.Controls.Add(myLabel2)
+			Dim myPaneLeft As New RadPane
+			myPaneLeft.Width = Unit.Pixel(100)
+			Dim myLabelLeft As New Label
+			myLabelLeft.Text = "Content of Left Pane"
+			myPaneLeft.Controls.Add(myLabelLeft)
 			' Items go in as pane, bar, pane, bar, pane, so each split bar sits between two panes.
-			mySplitter.Items.Add(myPane2)
+			mySplitter.Items.Add(myPaneLeft)
 
-			Dim myBar2 As New RadSplitBar
-			myBar2.CollapseMode = RadSplitBarCollapseMode.Forward
-			mySplitter.Items.Add(myBar2)
+			Dim myBarLeft As New RadSplitBar
+			myBarLeft.CollapseMode = RadSplitBarCollapseMode.Forward
+			mySplitter.Items.Add(myBarLeft)
 
-			Dim myPane1 As New RadPane
+			Dim myPaneMiddle As New RadPane
 			' This pane takes its content from ContentUrl and gets no child controls.
-			myPane1.ContentUrl = "http://google.com"
-			mySplitter.Items.Add(myPane1)
+			myPaneMiddle.ContentUrl = "http://google.com"
+			mySplitter.Items.Add(myPaneMiddle)
 
-			Dim myBar1 As New RadSplitBar
-			mySplitter.Items.Add(myBar1)
+			Dim myBarRight As New RadSplitBar
+			mySplitter.Items.Add(myBarRight)
 
-			Dim myPane As New RadPane
-            myPane.Scrolling = RadSplitterPaneScrolling.Both
+			Dim myPaneRight As New RadPane
+            myPaneRight.Scrolling = RadSplitterPaneScrolling.Both
 			' Only the outer panes get widths, 100 and 300 of the 700 px splitter; the middle pane
 			' has none set.
-			myPane.Width = Unit.Pixel(300)
+			myPaneRight.Width = Unit.Pixel(300)
 			Dim nestedSplitter2 As New RadSplitter
 			nestedSplitter2.Orientation = RadSplitterOrientation.Horizontal
 			nestedSplitter2.ID = "NestedSplitter2"
@@ -72,8 +72,8 @@ Namespace DynamicObjectCreation
 
 			' The nested splitter is complete before it goes into its pane, and the outer splitter
 			' joins the page last.
-			myPane.Controls.Add(nestedSplitter2)
-			mySplitter.Items.Add(myPane)
+			myPaneRight.Controls.Add(nestedSplitter2)
+			mySplitter.Items.Add(myPaneRight)
 			SplitterHolder.Controls.Add(mySplitter)
 		End Sub
 
