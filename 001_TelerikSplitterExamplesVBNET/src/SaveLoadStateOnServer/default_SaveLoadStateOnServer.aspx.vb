@@ -34,8 +34,7 @@ Partial Public Class [DefaultVB]
         ''' added here, in SetSettings and in the constructor.
         ''' </summary>
         Public Shared Function GetSettings(ByVal pane As RadPane) As PaneSettings
-            Dim settings As New PaneSettings(pane.Width, pane.Height, pane.MinWidth, pane.MinHeight, pane.MaxWidth, pane.MaxHeight, pane.InitiallyCollapsed, pane.Locked, pane.ContentUrl)
-            Return settings
+            Return New PaneSettings(pane.Width, pane.Height, pane.MinWidth, pane.MinHeight, pane.MaxWidth, pane.MaxHeight, pane.InitiallyCollapsed, pane.Locked, pane.ContentUrl)
         End Function
 
         Public Sub SetSettings(ByVal pane As RadPane)

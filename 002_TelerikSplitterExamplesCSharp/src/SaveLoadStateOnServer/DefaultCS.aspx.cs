@@ -105,7 +105,7 @@ namespace Telerik.SplitterExamplesCSharp.SaveLoadStateOnServer
 			/// </summary>
 			public static PaneSettings GetSettings(RadPane pane) 
 			{
-				PaneSettings ps = new PaneSettings(
+				return new PaneSettings(
 					pane.Width,
 					pane.Height,
 					pane.MinWidth,
@@ -115,7 +115,6 @@ namespace Telerik.SplitterExamplesCSharp.SaveLoadStateOnServer
 					pane.InitiallyCollapsed,
 					pane.Locked,
 					pane.ContentUrl);
-				return ps;
 			}
 			
 			/// <summary>
